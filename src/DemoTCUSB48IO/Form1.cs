@@ -4,6 +4,7 @@ namespace DemoTCUSB48IO
     using System.ComponentModel;
     using System.Drawing;
     using System.Windows.Forms;
+    using Module1 = Test_TCUSB48IO.TCUSB48IOx64;
 
     public partial class Form1 : Form
     {
@@ -1062,6 +1063,43 @@ namespace DemoTCUSB48IO
             // Runs on every close of the form and uses the same first argument as the Output and
             // Refresh calls.
             Module1.TCUSB48IO_Close(1);
+        }
+
+        private void buttonOpen_Click(object sender, EventArgs e)
+        {
+            // 0 opens whichever board is connected; the serial number then comes back here.
+            uint serie = Convert.ToUInt32(this.Txt_serie.Text);
+            int retour = Module1.TCUSB48IO_OpenN(1, ref serie);
+            if (retour == 0)
+            {
+                this.Txt_serie.Text = serie.ToString("00000000");
+                Module1.TCUSB48IO_Refresh(1);
+                this.timer1.Enabled = true;
+                this.buttonOpen.Enabled = false;
+            }
+            else
+            {
+                if (retour == 1) MessageBox.Show("Numero de serie incorrect");
+                if (retour == 2) MessageBox.Show("N° de module incorrect");
+                if (retour == 3) MessageBox.Show("Pas de module TC/USB-48IO détecté");
+                if (retour == 4) MessageBox.Show("Module non initialisé");
+                base.Close();
+            }
+        }
+
+        private void timer1_Tick(object sender, EventArgs e)
+        {
+            uint inputs = 0;
+            byte count = 0;
+            Module1.TCUSB48IO_Refresh(1);
+            Module1.TCUSB48IO_Input(1, ref inputs);
+            // Input i is bit i-1 of the word and its counter fills Txt_Ei; Lime means set.
+            for (int i = 1; i <= 32; i++)
+            {
+                Module1.TCUSB48IO_Counter(1, i, ref count);
+                this.groupBox1.Controls["Txt_E" + i].Text = Convert.ToString(count);
+                this.groupBox1.Controls["Btn_E" + i].BackColor = ((inputs >> (i - 1)) & 1) == 1 ? Color.Lime : Color.Green;
+            }
         }
 
         private void Form1_Load(object sender, EventArgs e)

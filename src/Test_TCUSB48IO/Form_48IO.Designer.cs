@@ -1376,6 +1376,7 @@ namespace Test_TCUSB48IO
             this.btn_wdg_rearm.TabIndex = 56;
             this.btn_wdg_rearm.Text = "WDG REARM";
             this.btn_wdg_rearm.UseVisualStyleBackColor = true;
+            this.btn_wdg_rearm.Click += new System.EventHandler(this.btn_wdg_rearm_Click);
             // 
             // btn_timer_onoff
             // 

@@ -196,6 +196,12 @@ namespace Test_TCUSB48IO
             
         }
 
+        private void btn_wdg_rearm_Click(object sender, EventArgs e)
+        {
+            // Rearm WDG
+            TCUSB48IOx64.TCUSB48IO_WdgRearm(1);
+        }
+
         private void btn_timer_onoff_Click(object sender, EventArgs e)
         {
             // The button text shows the action the next click will take, not the current state of

@@ -7,7 +7,7 @@ namespace Test_TCUSB48IO
 	/// P/Invoke declarations for the 64-bit native library; the process must run as 64-bit or
 	/// loading the DLL fails with BadImageFormatException on first call.
 	/// </summary>
-	class TCUSB48IOx64
+	public class TCUSB48IOx64
 	{
 		// Déclaration des dll dont les fonctions vont être utilisées
 

@@ -1,6 +1,7 @@
 using System;
 using System.Drawing;
 using System.Windows.Forms;
+using TCUSB48IO = Test_TCUSB48IO.TCUSB48IOx64;
 
 namespace WindowsFormsApplication1
 {
