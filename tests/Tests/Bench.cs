@@ -27,11 +27,11 @@ namespace Tests
             TCUSB48IOx64.TCUSB48IO_Refresh(1);
         }
 
+        /// <summary>The inputs of the board's last sample: a handler's own Refresh took it.</summary>
         public static uint Inputs()
         {
             uint inputs = 0;
-            Assert.Equal(0, TCUSB48IOx64.TCUSB48IO_Refresh(1));
-            TCUSB48IOx64.TCUSB48IO_Input(1, ref inputs);
+            Assert.Equal(0, TCUSB48IOx64.TCUSB48IO_Input(1, ref inputs));
             return inputs;
         }
 

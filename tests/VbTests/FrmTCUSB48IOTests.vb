@@ -32,10 +32,10 @@ Public Class FrmTCUSB48IOTests
 		CType(Part(button), Button).PerformClick()
 	End Sub
 
+	' The inputs of the board's last sample: a handler's own Refresh took it.
 	Shared Function Inputs() As UInt32
 		Dim word As UInt32 = 0
-		TCUSB48IOx64.TCUSB48IO_Refresh(1)
-		TCUSB48IOx64.TCUSB48IO_Input(1, word)
+		Assert.Equal(0, TCUSB48IOx64.TCUSB48IO_Input(1, word))
 		Return word
 	End Function
 
