@@ -25,13 +25,13 @@ static long now_ms(void)
 int TCUSB48IO_OpenN(int n, uint32_t *serial)
 {
     const char *board = getenv("TCUSB48IO_SERIAL");
-    uint32_t asked = *serial;
+    uint32_t asked = *serial, board_serial = board ? (uint32_t)strtoul(board, NULL, 10) : 0;
     int ret = 0;
     if (board == NULL) ret = 3;
     else if (n < 1) ret = 2;
-    else if (asked != 0 && asked != (uint32_t)strtoul(board, NULL, 10)) ret = 1;
+    else if (asked != 0 && asked != board_serial) ret = 1;
     else {
-        *serial = (uint32_t)strtoul(board, NULL, 10);
+        *serial = board_serial;
         open_module = n;
     }
     fprintf(stderr, "TCUSB48IO_OpenN(%d, %u) = %d, serial %u\n", n, asked, ret, *serial);
@@ -48,7 +48,7 @@ int TCUSB48IO_Close(int n)
 
 int TCUSB48IO_Refresh(int n)
 {
-    uint32_t sample;
+    uint32_t sample, rises;
     int e;
     if (n != open_module) return 4;
     if (wdg_armed && now_ms() - wdg_last >= wdg_ms) {
@@ -57,8 +57,9 @@ int TCUSB48IO_Refresh(int n)
         fprintf(stderr, "watchdog expired after %ld ms: outputs 0x0000\n", wdg_ms);
     }
     sample = outputs | ((uint32_t)outputs << 16);
+    rises = sample & ~inputs;
     for (e = 1; e <= 32; e++)
-        if ((sample & ~inputs) & (1u << (e - 1))) counts[e]++;
+        if (rises & (1u << (e - 1))) counts[e]++;
     inputs = sample;
     return 0;
 }

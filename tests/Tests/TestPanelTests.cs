@@ -35,7 +35,7 @@ namespace Tests
             Bench.Click(form, "btn_open");
             Assert.Equal("none", number.Text);
 
-            Environment.SetEnvironmentVariable("TCUSB48IO_SERIAL", "1234");
+            Environment.SetEnvironmentVariable("TCUSB48IO_SERIAL", Bench.Serial.ToString());
             Bench.Click(form, "btn_open");
             Assert.Equal("1234", number.Text);
         }
