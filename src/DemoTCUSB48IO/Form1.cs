@@ -1067,8 +1067,14 @@ namespace DemoTCUSB48IO
 
         private void buttonOpen_Click(object sender, EventArgs e)
         {
-            // 0 opens whichever board is connected; the serial number then comes back here.
-            uint serie = Convert.ToUInt32(this.Txt_serie.Text);
+            // 0 opens whichever board is connected; the serial number then comes back here. A text
+            // that is no whole number from 0 to 4294967295 is reported and the form stays open.
+            uint serie;
+            if (!uint.TryParse(this.Txt_serie.Text, out serie))
+            {
+                MessageBox.Show("Numero de serie incorrect");
+                return;
+            }
             int retour = Module1.TCUSB48IO_OpenN(1, ref serie);
             if (retour == 0)
             {
@@ -1129,7 +1135,7 @@ namespace DemoTCUSB48IO
 
         /// <summary>
         /// S1 is bit 0, mask 1. The steps run in this order: flip the shadow, send the word,
-        /// refresh, then recolour.
+        /// refresh, then recolour; a refused word ends it after the send.
         /// </summary>
         private void Btn_S1_Click(object sender, EventArgs e)
         {
@@ -1144,8 +1150,11 @@ namespace DemoTCUSB48IO
             // The full word is sent, not a single bit, so every other output is written again with
             // the level held in D_output.
             num = Module1.TCUSB48IO_Output(1, this.D_output);
-            // Refresh follows every Output call and takes the same first argument 1 as Output and
-            // Close.
+            // A refused word, for example 4 before Open!, leaves the card as it was: the bit is put
+            // back and the colour kept.
+            if (num != 0) { this.D_output ^= 1; return; }
+            // Refresh follows every accepted Output call and takes the same first argument 1 as
+            // Output and Close.
             Module1.TCUSB48IO_Refresh(1);
             // Lime means the bit is now 1 and Green means it is 0. The colour is flipped rather
             // than read from D_output, so it matches the bit only because Form1_Load starts both
@@ -1169,6 +1178,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x200));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x200; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S10.BackColor == Color.Lime)
             {
@@ -1189,6 +1199,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x400));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x400; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S11.BackColor == Color.Lime)
             {
@@ -1209,6 +1220,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x800));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x800; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S12.BackColor == Color.Lime)
             {
@@ -1229,6 +1241,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x1000));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x1000; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S13.BackColor == Color.Lime)
             {
@@ -1249,6 +1262,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x2000));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x2000; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S14.BackColor == Color.Lime)
             {
@@ -1269,6 +1283,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x4000));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x4000; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S15.BackColor == Color.Lime)
             {
@@ -1289,6 +1304,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x8000));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x8000; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S16.BackColor == Color.Lime)
             {
@@ -1309,6 +1325,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 2));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 2; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S2.BackColor == Color.Lime)
             {
@@ -1329,6 +1346,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 4));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 4; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S3.BackColor == Color.Lime)
             {
@@ -1349,6 +1367,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 8));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 8; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S4.BackColor == Color.Lime)
             {
@@ -1369,6 +1388,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x10));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x10; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S5.BackColor == Color.Lime)
             {
@@ -1389,6 +1409,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x20));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x20; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S6.BackColor == Color.Lime)
             {
@@ -1409,6 +1430,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x40));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x40; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S7.BackColor == Color.Lime)
             {
@@ -1429,6 +1451,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x80));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x80; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S8.BackColor == Color.Lime)
             {
@@ -1449,6 +1472,7 @@ namespace DemoTCUSB48IO
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x100));
             this.D_output = result;
             num = Module1.TCUSB48IO_Output(1, this.D_output);
+            if (num != 0) { this.D_output ^= 0x100; return; }
             Module1.TCUSB48IO_Refresh(1);
             if (this.Btn_S9.BackColor == Color.Lime)
             {

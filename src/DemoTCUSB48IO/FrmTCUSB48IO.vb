@@ -9,7 +9,7 @@ Public Partial Class FrmTCUSB48IO
 	''' </summary>
 	Dim D_output As UInt16 = 0
 	''' <summary>
-	''' Holds the last return code. Only buttonOpen_Click tests it.
+	''' Holds the last return code, which buttonOpen_Click and the S buttons test.
 	''' </summary>
 	Dim err As Integer=0
 	Dim ModuleOpened As Boolean = False
@@ -28,9 +28,13 @@ Public Partial Class FrmTCUSB48IO
 		Dim D_intput As byte=0
    		Dim Exti_intput As byte=0
    		
-   		' CType throws if the text is not a whole number from 0 to 4294967295, for example if it
-   		' is empty, negative or has letters.
-   		SN = CType(TextBoxSN.Text, UInt32)
+   		' A text that is not a whole number from 0 to 4294967295, for example an empty box, a
+   		' negative number or letters, is reported as a wrong serial number, and the form stays
+   		' open for another try.
+   		If Not UInt32.TryParse(TextBoxSN.Text, SN) Then
+   			MessageBox.Show("Numero de serie incorrect")
+   			Exit Sub
+   		End If
    		
 		' N is the module number. Every later call passes 1 as its first argument, the same value
 		' as N.
@@ -75,6 +79,9 @@ Public Partial Class FrmTCUSB48IO
    		' The whole 16-bit word goes out on every click, so the other fifteen outputs are re-sent
    		' with their stored state.
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		' A refused word, for example 4 before Open!, leaves the board as it was: the bit is put
+   		' back and the colour kept.
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 1) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		' The colour is flipped here, not read back from the board. It matches the bit only
    		' because D_output starts at 0 with every button Green and both change together.
@@ -88,6 +95,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S2.Click
    		D_output=Convert.ToUInt16(D_output xor 2)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 2) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S2.BackColor = Color.Lime) Then
    			Btn_S2.BackColor = Color.Green
@@ -99,6 +107,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S3.Click
    		D_output=Convert.ToUInt16(D_output xor 4)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 4) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S3.BackColor = Color.Lime) Then
    			Btn_S3.BackColor = Color.Green
@@ -110,6 +119,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S4.Click
    		D_output=Convert.ToUInt16(D_output xor 8)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 8) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S4.BackColor = Color.Lime) Then
    			Btn_S4.BackColor = Color.Green
@@ -121,6 +131,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S5.Click
    		D_output=Convert.ToUInt16(D_output xor 16)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 16) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S5.BackColor = Color.Lime) Then
    			Btn_S5.BackColor = Color.Green
@@ -132,6 +143,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S6.Click
    		D_output=Convert.ToUInt16(D_output xor 32)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 32) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S6.BackColor = Color.Lime) Then
    			Btn_S6.BackColor = Color.Green
@@ -143,6 +155,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S7.Click
    		D_output=Convert.ToUInt16(D_output xor 64)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 64) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S7.BackColor = Color.Lime) Then
    			Btn_S7.BackColor = Color.Green
@@ -154,6 +167,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S8.Click
    		D_output=Convert.ToUInt16(D_output xor 128)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 128) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S8.BackColor = Color.Lime) Then
    			Btn_S8.BackColor = Color.Green
@@ -165,6 +179,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S9.Click
    		D_output=Convert.ToUInt16(D_output xor 256)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 256) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S9.BackColor = Color.Lime) Then
    			Btn_S9.BackColor = Color.Green
@@ -176,6 +191,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S10.Click
    		D_output=Convert.ToUInt16(D_output xor 512)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 512) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S10.BackColor = Color.Lime) Then
    			Btn_S10.BackColor = Color.Green
@@ -187,6 +203,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S11.Click
    		D_output=Convert.ToUInt16(D_output xor 1024)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 1024) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S11.BackColor = Color.Lime) Then
    			Btn_S11.BackColor = Color.Green
@@ -198,6 +215,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S12.Click
    		D_output=Convert.ToUInt16(D_output xor 2048)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 2048) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S12.BackColor = Color.Lime) Then
    			Btn_S12.BackColor = Color.Green
@@ -209,6 +227,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S13.Click
    		D_output=Convert.ToUInt16(D_output xor 4096)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 4096) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S13.BackColor = Color.Lime) Then
    			Btn_S13.BackColor = Color.Green
@@ -220,6 +239,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S14.Click
    		D_output=Convert.ToUInt16(D_output xor 8192)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 8192) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S14.BackColor = Color.Lime) Then
    			Btn_S14.BackColor = Color.Green
@@ -231,6 +251,7 @@ Public Partial Class FrmTCUSB48IO
    	Private Sub Btn_S15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S15.Click
    		D_output=Convert.ToUInt16(D_output xor 16384)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 16384) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S15.BackColor = Color.Lime) Then
    			Btn_S15.BackColor = Color.Green
@@ -244,6 +265,7 @@ Public Partial Class FrmTCUSB48IO
    		' drive.
    		D_output=Convert.ToUInt16(D_output xor 32768)
    		err = TCUSB48IO.TCUSB48IO_Output(1, D_output)
+   		If err <> 0 Then D_output = Convert.ToUInt16(D_output Xor 32768) : Exit Sub
    		TCUSB48IO.TCUSB48IO_Refresh(1)
    		If (Btn_S16.BackColor = Color.Lime) Then
    			Btn_S16.BackColor = Color.Green

@@ -84,6 +84,9 @@ namespace WindowsFormsApplication1
             D_output = Convert.ToUInt16(D_output ^ 0x01);
             // Writes the full output word for module 1, not just the changed bit.
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            // A refused word, for example when the module did not open, leaves it as it was: the
+            // bit is put back and the colour kept.
+            if (retour != 0) { D_output ^= 0x01; return; }
             // Called after Output so the new word reaches the module before the handler returns.
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
@@ -111,6 +114,7 @@ namespace WindowsFormsApplication1
             // Same pattern as S1: 0x02 is bit 1, output S2.
             D_output = Convert.ToUInt16(D_output ^ 0x02);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x02; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S2.BackColor == Color.Lime)
@@ -132,6 +136,7 @@ namespace WindowsFormsApplication1
             // 0x04 is bit 2, output S3.
             D_output = Convert.ToUInt16(D_output ^ 0x04);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x04; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S3.BackColor == Color.Lime)
@@ -153,6 +158,7 @@ namespace WindowsFormsApplication1
             // 0x08 is bit 3, output S4.
             D_output = Convert.ToUInt16(D_output ^ 0x08);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x08; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S4.BackColor == Color.Lime)
@@ -173,6 +179,7 @@ namespace WindowsFormsApplication1
             // 0x10 is bit 4, output S5.
             D_output = Convert.ToUInt16(D_output ^ 0x10);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x10; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S5.BackColor == Color.Lime)
@@ -193,6 +200,7 @@ namespace WindowsFormsApplication1
             // 0x20 is bit 5, output S6.
             D_output = Convert.ToUInt16(D_output ^ 0x20);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x20; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S6.BackColor == Color.Lime)
@@ -214,6 +222,7 @@ namespace WindowsFormsApplication1
             // 0x40 is bit 6, output S7.
             D_output = Convert.ToUInt16(D_output ^ 0x40);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x40; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S7.BackColor == Color.Lime)
@@ -235,6 +244,7 @@ namespace WindowsFormsApplication1
             // 0x80 is bit 7, output S8.
             D_output = Convert.ToUInt16(D_output ^ 0x80);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x80; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S8.BackColor == Color.Lime)
@@ -256,6 +266,7 @@ namespace WindowsFormsApplication1
             // 0x100 is bit 8, output S9. The upper byte starts here.
             D_output = Convert.ToUInt16(D_output ^ 0x100);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x100; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S9.BackColor == Color.Lime)
@@ -277,6 +288,7 @@ namespace WindowsFormsApplication1
             // 0x200 is bit 9, output S10.
             D_output = Convert.ToUInt16(D_output ^ 0x200);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x200; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S10.BackColor == Color.Lime)
@@ -298,6 +310,7 @@ namespace WindowsFormsApplication1
             // 0x400 is bit 10, output S11.
             D_output = Convert.ToUInt16(D_output ^ 0x400);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x400; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S11.BackColor == Color.Lime)
@@ -319,6 +332,7 @@ namespace WindowsFormsApplication1
             // 0x800 is bit 11, output S12.
             D_output = Convert.ToUInt16(D_output ^ 0x800);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x800; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S12.BackColor == Color.Lime)
@@ -340,6 +354,7 @@ namespace WindowsFormsApplication1
             // 0x1000 is bit 12, output S13.
             D_output = Convert.ToUInt16(D_output ^ 0x1000);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x1000; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S13.BackColor == Color.Lime)
@@ -361,6 +376,7 @@ namespace WindowsFormsApplication1
             // 0x2000 is bit 13, output S14.
             D_output = Convert.ToUInt16(D_output ^ 0x2000);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x2000; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S14.BackColor == Color.Lime)
@@ -382,6 +398,7 @@ namespace WindowsFormsApplication1
             // 0x4000 is bit 14, output S15.
             D_output = Convert.ToUInt16(D_output ^ 0x4000);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x4000; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S15.BackColor == Color.Lime)
@@ -403,6 +420,7 @@ namespace WindowsFormsApplication1
             // 0x8000 is bit 15, the top bit of the ushort, output S16.
             D_output = Convert.ToUInt16(D_output ^ 0x8000);
             retour = TCUSB48IO.TCUSB48IO_Output(mod, D_output);
+            if (retour != 0) { D_output ^= 0x8000; return; }
             TCUSB48IO.TCUSB48IO_Refresh(mod);
 
             if (Btn_S16.BackColor == Color.Lime)

@@ -67,10 +67,15 @@ namespace Tests
         }
 
         [Fact]
-        public void OpenButtonWithAWrongSerialSaysSoAndCloses()
+        public void OpenButtonWithNoNumberOrAWrongSerialSaysSo()
         {
             Bench.Reset();
             var form = Bench.Shown(new DemoTCUSB48IO.Form1());
+            // No number: the form stays open for another try.
+            Bench.Get<TextBox>(form, "Txt_serie").Text = "";
+            Assert.Equal("Numero de serie incorrect", Bench.MessageOf(() => Bench.Click(form, "buttonOpen")));
+            Assert.False(form.IsDisposed);
+            // A serial that is not the board's: the form closes.
             Bench.Get<TextBox>(form, "Txt_serie").Text = "99";
             Assert.Equal("Numero de serie incorrect", Bench.MessageOf(() => Bench.Click(form, "buttonOpen")));
             Assert.True(form.IsDisposed);

@@ -50,7 +50,7 @@ Public Class FrmTCUSB48IOTests
 	End Sub
 
 	<Fact>
-	Public Sub OpenWithAWrongSerialSaysSoAndCloses()
+	Public Sub OpenWithNoNumberOrAWrongSerialSaysSo()
 		Dim text As String = Nothing
 		Dim timer As New Timer With {.Interval = 200}
 		AddHandler timer.Tick, Sub()
@@ -64,6 +64,14 @@ Public Class FrmTCUSB48IOTests
 				End If
 			Next
 		End Sub
+		' No number: the form stays open for another try.
+		Part("TextBoxSN").Text = ""
+		timer.Start()
+		Click("buttonOpen")
+		Assert.Equal("Numero de serie incorrect", text)
+		Assert.False(form.IsDisposed)
+		text = Nothing
+		' A serial that is not the board's: the form closes.
 		Part("TextBoxSN").Text = "99"
 		timer.Start()
 		Click("buttonOpen")
