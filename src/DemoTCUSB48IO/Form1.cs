@@ -4,7 +4,7 @@ namespace DemoTCUSB48IO
     using System.ComponentModel;
     using System.Drawing;
     using System.Windows.Forms;
-    using Module1 = Test_TCUSB48IO.TCUSB48IOx64;
+    using TCUSB48IO = Test_TCUSB48IO.TCUSB48IOx64;
 
     public partial class Form1 : Form
     {
@@ -1062,7 +1062,7 @@ namespace DemoTCUSB48IO
         {
             // Runs on every close of the form and uses the same first argument as the Output and
             // Refresh calls.
-            Module1.TCUSB48IO_Close(1);
+            TCUSB48IO.TCUSB48IO_Close(1);
         }
 
         private void buttonOpen_Click(object sender, EventArgs e)
@@ -1075,11 +1075,11 @@ namespace DemoTCUSB48IO
                 MessageBox.Show("Numero de serie incorrect");
                 return;
             }
-            int retour = Module1.TCUSB48IO_OpenN(1, ref serie);
+            int retour = TCUSB48IO.TCUSB48IO_OpenN(1, ref serie);
             if (retour == 0)
             {
                 this.Txt_serie.Text = serie.ToString("00000000");
-                Module1.TCUSB48IO_Refresh(1);
+                TCUSB48IO.TCUSB48IO_Refresh(1);
                 this.timer1.Enabled = true;
                 this.buttonOpen.Enabled = false;
             }
@@ -1097,12 +1097,12 @@ namespace DemoTCUSB48IO
         {
             uint inputs = 0;
             byte count = 0;
-            Module1.TCUSB48IO_Refresh(1);
-            Module1.TCUSB48IO_Input(1, ref inputs);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Input(1, ref inputs);
             // Input i is bit i-1 of the word and its counter fills Txt_Ei; Lime means set.
             for (int i = 1; i <= 32; i++)
             {
-                Module1.TCUSB48IO_Counter(1, i, ref count);
+                TCUSB48IO.TCUSB48IO_Counter(1, i, ref count);
                 this.groupBox1.Controls["Txt_E" + i].Text = Convert.ToString(count);
                 this.groupBox1.Controls["Btn_E" + i].BackColor = ((inputs >> (i - 1)) & 1) == 1 ? Color.Lime : Color.Green;
             }
@@ -1149,13 +1149,13 @@ namespace DemoTCUSB48IO
             this.D_output = result;
             // The full word is sent, not a single bit, so every other output is written again with
             // the level held in D_output.
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             // A refused word, for example 4 before Open!, leaves the card as it was: the bit is put
             // back and the colour kept.
             if (num != 0) { this.D_output ^= 1; return; }
             // Refresh follows every accepted Output call and takes the same first argument 1 as
             // Output and Close.
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             // Lime means the bit is now 1 and Green means it is 0. The colour is flipped rather
             // than read from D_output, so it matches the bit only because Form1_Load starts both
             // at off and each click flips both once.
@@ -1177,9 +1177,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x200));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x200; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S10.BackColor == Color.Lime)
             {
                 this.Btn_S10.BackColor = Color.Green;
@@ -1198,9 +1198,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x400));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x400; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S11.BackColor == Color.Lime)
             {
                 this.Btn_S11.BackColor = Color.Green;
@@ -1219,9 +1219,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x800));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x800; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S12.BackColor == Color.Lime)
             {
                 this.Btn_S12.BackColor = Color.Green;
@@ -1240,9 +1240,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x1000));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x1000; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S13.BackColor == Color.Lime)
             {
                 this.Btn_S13.BackColor = Color.Green;
@@ -1261,9 +1261,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x2000));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x2000; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S14.BackColor == Color.Lime)
             {
                 this.Btn_S14.BackColor = Color.Green;
@@ -1282,9 +1282,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x4000));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x4000; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S15.BackColor == Color.Lime)
             {
                 this.Btn_S15.BackColor = Color.Green;
@@ -1303,9 +1303,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x8000));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x8000; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S16.BackColor == Color.Lime)
             {
                 this.Btn_S16.BackColor = Color.Green;
@@ -1324,9 +1324,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 2));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 2; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S2.BackColor == Color.Lime)
             {
                 this.Btn_S2.BackColor = Color.Green;
@@ -1345,9 +1345,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 4));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 4; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S3.BackColor == Color.Lime)
             {
                 this.Btn_S3.BackColor = Color.Green;
@@ -1366,9 +1366,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 8));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 8; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S4.BackColor == Color.Lime)
             {
                 this.Btn_S4.BackColor = Color.Green;
@@ -1387,9 +1387,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x10));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x10; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S5.BackColor == Color.Lime)
             {
                 this.Btn_S5.BackColor = Color.Green;
@@ -1408,9 +1408,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x20));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x20; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S6.BackColor == Color.Lime)
             {
                 this.Btn_S6.BackColor = Color.Green;
@@ -1429,9 +1429,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x40));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x40; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S7.BackColor == Color.Lime)
             {
                 this.Btn_S7.BackColor = Color.Green;
@@ -1450,9 +1450,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x80));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x80; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S8.BackColor == Color.Lime)
             {
                 this.Btn_S8.BackColor = Color.Green;
@@ -1471,9 +1471,9 @@ namespace DemoTCUSB48IO
             int num;
             ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x100));
             this.D_output = result;
-            num = Module1.TCUSB48IO_Output(1, this.D_output);
+            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             if (num != 0) { this.D_output ^= 0x100; return; }
-            Module1.TCUSB48IO_Refresh(1);
+            TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S9.BackColor == Color.Lime)
             {
                 this.Btn_S9.BackColor = Color.Green;
