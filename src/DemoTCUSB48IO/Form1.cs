@@ -1139,20 +1139,18 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S1_Click(object sender, EventArgs e)
         {
-            int num;
             // XOR flips only this output's bit and leaves the others as they are; with D_output at
             // 0x0005, S1 gives 0x0004. Both operands fit in 16 bits, so the int result never
             // exceeds 0xFFFF and Convert.ToUInt16 cannot overflow.
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 1));
             // The shadow is stored before sending, so the word written to the card and D_output
             // hold the same value.
-            this.D_output = result;
+            this.D_output = Convert.ToUInt16(this.D_output ^ 1);
             // The full word is sent, not a single bit, so every other output is written again with
             // the level held in D_output.
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
             // A refused word, for example 4 before Open!, leaves the card as it was: the bit is put
             // back and the colour kept.
-            if (num != 0) { this.D_output ^= 1; return; }
+            if (retour != 0) { this.D_output ^= 1; return; }
             // Refresh follows every accepted Output call and takes the same first argument 1 as
             // Output and Close.
             TCUSB48IO.TCUSB48IO_Refresh(1);
@@ -1174,11 +1172,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S10_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x200));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x200; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x200);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x200; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S10.BackColor == Color.Lime)
             {
@@ -1195,11 +1191,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S11_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x400));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x400; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x400);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x400; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S11.BackColor == Color.Lime)
             {
@@ -1216,11 +1210,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S12_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x800));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x800; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x800);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x800; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S12.BackColor == Color.Lime)
             {
@@ -1237,11 +1229,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S13_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x1000));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x1000; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x1000);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x1000; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S13.BackColor == Color.Lime)
             {
@@ -1258,11 +1248,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S14_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x2000));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x2000; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x2000);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x2000; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S14.BackColor == Color.Lime)
             {
@@ -1279,11 +1267,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S15_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x4000));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x4000; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x4000);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x4000; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S15.BackColor == Color.Lime)
             {
@@ -1300,11 +1286,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S16_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x8000));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x8000; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x8000);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x8000; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S16.BackColor == Color.Lime)
             {
@@ -1321,11 +1305,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S2_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 2));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 2; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 2);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 2; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S2.BackColor == Color.Lime)
             {
@@ -1342,11 +1324,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S3_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 4));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 4; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 4);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 4; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S3.BackColor == Color.Lime)
             {
@@ -1363,11 +1343,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S4_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 8));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 8; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 8);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 8; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S4.BackColor == Color.Lime)
             {
@@ -1384,11 +1362,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S5_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x10));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x10; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x10);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x10; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S5.BackColor == Color.Lime)
             {
@@ -1405,11 +1381,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S6_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x20));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x20; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x20);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x20; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S6.BackColor == Color.Lime)
             {
@@ -1426,11 +1400,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S7_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x40));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x40; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x40);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x40; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S7.BackColor == Color.Lime)
             {
@@ -1447,11 +1419,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S8_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x80));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x80; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x80);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x80; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S8.BackColor == Color.Lime)
             {
@@ -1468,11 +1438,9 @@ namespace DemoTCUSB48IO
         /// </summary>
         private void Btn_S9_Click(object sender, EventArgs e)
         {
-            int num;
-            ushort result = Convert.ToUInt16((int)(this.D_output ^ 0x100));
-            this.D_output = result;
-            num = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
-            if (num != 0) { this.D_output ^= 0x100; return; }
+            this.D_output = Convert.ToUInt16(this.D_output ^ 0x100);
+            int retour = TCUSB48IO.TCUSB48IO_Output(1, this.D_output);
+            if (retour != 0) { this.D_output ^= 0x100; return; }
             TCUSB48IO.TCUSB48IO_Refresh(1);
             if (this.Btn_S9.BackColor == Color.Lime)
             {
