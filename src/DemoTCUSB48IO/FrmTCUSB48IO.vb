@@ -25,8 +25,6 @@ Public Partial Class FrmTCUSB48IO
 	Private Sub buttonOpen_Click(sender As Object, e As EventArgs) Handles buttonOpen.Click
 		Dim SN As UInt32 = 0
 		Dim N As int32 = 1
-		Dim D_intput As byte=0
-   		Dim Exti_intput As byte=0
    		
    		' A text that is not a whole number from 0 to 4294967295, for example an empty box, a
    		' negative number or letters, is reported as a wrong serial number, and the form stays
